@@ -11,7 +11,7 @@ Public Class Form1
         btnmin.Left = Me.Width - 105
     End Sub
 
-    Private Sub btnexit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexit.Click
+    Private Sub btnexit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexit.Click, ExitToolStripMenuItem.Click
         Me.Close()
     End Sub
 
@@ -45,10 +45,6 @@ Public Class Form1
         If FontDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             RichTextBox1.Font = FontDialog1.Font
         End If
-    End Sub
-
-    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
-        Me.Close()
     End Sub
 
     Private Sub RunToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RunToolStripMenuItem.Click

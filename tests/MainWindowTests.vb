@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-
 Public Class MainWindowTests
     Private ReadOnly Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
 

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Drives the program's windows as a user would, from the test's own thread.
 ''' </summary>
