@@ -1,5 +1,5 @@
 Public Class Form2
-    Private Sub Form1_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
+    Private Sub Form2_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
         ' Fixed offsets keep the browser and buttons pinned to the right and bottom edges; a
         ' 768x469 window gives a 743x414 browser.
         WebBrowser1.Width = Me.Width - 25
