@@ -10,7 +10,6 @@ Public Class FlowThemeTests
         Dim theme As New FlowTheme With {.Colors = Colours.Select(Function(c) New Bloom With {.Value = Color.FromArgb(c)}).ToArray()}
         Assert.Equal(Designed, theme.Customization)
         Using f As New Form5
-            theme.Customization = Designed
             Assert.Equal(Colours, f.FlowTheme1.Colors.Select(Function(b) b.Value.ToArgb()).ToArray())
         End Using
     End Sub
